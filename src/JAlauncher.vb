@@ -21,7 +21,7 @@ Public Class JAlauncher
         ' The relative name is checked against the current working directory, not the launcher's
         ' folder, so starting from elsewhere shows the error dialog.
         If File.Exists("jasp.exe") = True Then
-            Process.Start("jasp.exe ")
+            Process.Start("jasp.exe")
             ' The launcher closes only once the game process has started; the game keeps running
             ' as its own process.
             Me.Close()
