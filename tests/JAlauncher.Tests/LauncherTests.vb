@@ -39,8 +39,13 @@ Public Class LauncherTests
         Return parent.Controls.Find(name, True)(0)
     End Function
 
+    ''' <summary>Calls the protected member through which the framework passes on a user's click or key.</summary>
+    Private Shared Sub Raise(declaring As Type, target As Control, method As String, argument As Object)
+        declaring.GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {argument})
+    End Sub
+
     Private Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Raise(GetType(Control), control, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>
@@ -135,14 +140,14 @@ Public Class LauncherTests
         ClickAndAnswer("launcherlbl", "mnuAbout",
             Sub(about)
                 Dim link = CType(Find(about, "LinkLabel1"), LinkLabel)
-                GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                Raise(GetType(LinkLabel), link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
             End Sub)
         Assert.Equal({"iexplore.exe mailto:contact@launcher.example"}, LogLines(1))
     End Sub
 
     <Fact>
     Public Sub AboutClosesOnEsc()
-        ClickAndAnswer("launcherlbl", "mnuAbout", Sub(about) GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(about, {Keys.Escape}))
+        ClickAndAnswer("launcherlbl", "mnuAbout", Sub(about) Raise(GetType(Form), about, "ProcessDialogKey", Keys.Escape))
     End Sub
 
     <Theory>
