@@ -30,6 +30,7 @@ Public Class JAlauncher
             Beep()
             ' The dialog is modal, and the launcher stays open for another try afterwards.
             error_screan.ShowDialog()
+            error_screan.Dispose()
         End If
     End Sub
 
@@ -42,6 +43,7 @@ Public Class JAlauncher
             Dim error_screan As New errorscrean
             Beep()
             error_screan.ShowDialog()
+            error_screan.Dispose()
 
         End If
     End Sub
@@ -50,6 +52,7 @@ Public Class JAlauncher
         Dim about As New mnuAbout
         Beep()
         about.ShowDialog()
+        about.Dispose()
 
     End Sub
 
@@ -62,11 +65,13 @@ Public Class JAlauncher
             Dim cfg As New cfgfile
 
             cfg.ShowDialog()
+            cfg.Dispose()
 
         Else
             Dim error_screan As New errorscrean
             Beep()
             error_screan.ShowDialog()
+            error_screan.Dispose()
 
         End If
 
@@ -76,12 +81,14 @@ Public Class JAlauncher
         If File.Exists("jasp.exe") = True Then
             Dim lvl As New lvlMenu
             lvl.ShowDialog()
+            lvl.Dispose()
 
 
         Else
             Dim error_screan As New errorscrean
             Beep()
             error_screan.ShowDialog()
+            error_screan.Dispose()
         End If
     End Sub
 
@@ -90,11 +97,13 @@ Public Class JAlauncher
             Dim userv As New userlvlvb
 
             userv.ShowDialog()
+            userv.Dispose()
 
         Else
             Dim error_screan As New errorscrean
             Beep()
             error_screan.ShowDialog()
+            error_screan.Dispose()
         End If
     End Sub
 
