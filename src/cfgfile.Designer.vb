@@ -17,7 +17,7 @@ Partial Class cfgfile
     Friend WithEvents cfg1 As System.Windows.Forms.Button
     Friend WithEvents cfg2 As System.Windows.Forms.Button
     Friend WithEvents cfg3 As System.Windows.Forms.Button
-    Friend WithEvents cgf4 As System.Windows.Forms.Button
+    Friend WithEvents cfg4 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -36,7 +36,7 @@ Partial Class cfgfile
         Me.cfg1 = New System.Windows.Forms.Button
         Me.cfg2 = New System.Windows.Forms.Button
         Me.cfg3 = New System.Windows.Forms.Button
-        Me.cgf4 = New System.Windows.Forms.Button
+        Me.cfg4 = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Button1 = New System.Windows.Forms.Button
@@ -83,16 +83,16 @@ Partial Class cfgfile
         Me.cfg3.TabIndex = 2
         Me.cfg3.Text = "Player 3"
         '
-        'cgf4
+        'cfg4
         '
-        Me.cgf4.BackColor = System.Drawing.Color.Black
-        Me.cgf4.BackgroundImage = CType(resources.GetObject("cgf4.BackgroundImage"), System.Drawing.Image)
-        Me.cgf4.ForeColor = System.Drawing.Color.White
-        Me.cgf4.Location = New System.Drawing.Point(176, 16)
-        Me.cgf4.Name = "cgf4"
-        Me.cgf4.Size = New System.Drawing.Size(56, 24)
-        Me.cgf4.TabIndex = 3
-        Me.cgf4.Text = "Player 4"
+        Me.cfg4.BackColor = System.Drawing.Color.Black
+        Me.cfg4.BackgroundImage = CType(resources.GetObject("cfg4.BackgroundImage"), System.Drawing.Image)
+        Me.cfg4.ForeColor = System.Drawing.Color.White
+        Me.cfg4.Location = New System.Drawing.Point(176, 16)
+        Me.cfg4.Name = "cfg4"
+        Me.cfg4.Size = New System.Drawing.Size(56, 24)
+        Me.cfg4.TabIndex = 3
+        Me.cfg4.Text = "Player 4"
         '
         'Label1
         '
@@ -112,7 +112,7 @@ Partial Class cfgfile
         Me.GroupBox1.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox1.Controls.Add(Me.cfg2)
         Me.GroupBox1.Controls.Add(Me.cfg3)
-        Me.GroupBox1.Controls.Add(Me.cgf4)
+        Me.GroupBox1.Controls.Add(Me.cfg4)
         Me.GroupBox1.Controls.Add(Me.cfg1)
         Me.GroupBox1.ForeColor = System.Drawing.Color.White
         Me.GroupBox1.Location = New System.Drawing.Point(8, 40)

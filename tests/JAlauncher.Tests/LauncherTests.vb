@@ -168,7 +168,7 @@ Public Class LauncherTests
     <InlineData("cfg1", "jasp.exe +set fs_game profilesplayer1")>
     <InlineData("cfg2", "jasp.exe +set fs_game profilesplayer2")>
     <InlineData("cfg3", "jasp.exe +set fs_game profilesplayer3")>
-    <InlineData("cgf4", "jasp.exe +set fs_game profilesplayer4")>
+    <InlineData("cfg4", "jasp.exe +set fs_game profilesplayer4")>
     <InlineData("mpcfg1", "jamp.exe +set fs_game profilesplayer1")>
     <InlineData("mpcfg2", "jamp.exe +set fs_game profilesplayer2")>
     <InlineData("mpcfg3", "jamp.exe +set fs_game profilesplayer3")>
