@@ -30,7 +30,7 @@ Public Class cfgfile
         Me.Close()
     End Sub
 
-    Private Sub cgf4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cfg4.Click
+    Private Sub cfg4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cfg4.Click
         System.Diagnostics.Process.Start("jasp.exe", "+set fs_game \profiles\player4")
         Me.Close()
     End Sub
